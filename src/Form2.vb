@@ -6,7 +6,6 @@ Imports System
 Imports System.Math
 Imports System.Drawing.Printing
 Imports System.Drawing.Imaging
-Imports System.Windows.Forms.IDataObject
 
 
 Partial Public Class Form2
