@@ -30,7 +30,7 @@ Partial Public Class Form2
         Me.Show()
     End Sub
 
-    Private Sub Form2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Form2_Click(sender As System.Object, e As System.EventArgs) Handles Me.Click
         Form1.speak(" ")
     End Sub
 
@@ -68,14 +68,14 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub Form2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         On Error Resume Next
         drag = True
         mousex = Windows.Forms.Cursor.Position.X - Me.Left
         mousey = Windows.Forms.Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub Form2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         On Error Resume Next
         If drag Then
             Me.Top = Windows.Forms.Cursor.Position.Y - mousey
@@ -83,11 +83,11 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub Form2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         drag = False
     End Sub
 
-    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' The colors are recorded before the mode switch runs, so they hold the colors as the form
         ' loaded.
@@ -103,7 +103,7 @@ Partial Public Class Form2
                 DisableEntries()
             Case "ccc"
                 lblGrey.Visible = False
-                LinkpapaTsoftware.Visible = False
+                LinkzalraLin.Visible = False
                 DisableEntries()
             Case "pro"
                 lblGrey.Visible = False
