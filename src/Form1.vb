@@ -264,33 +264,32 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' Each site's menu entry stays visible only while its marker file SM&lt;site&gt;.txt exists in
-    ''' the StartPDM folder. The Windows file system ignores case, so SMamazon.txt here and
-    ''' SMAmazon.txt elsewhere are the same file.
+    ''' the StartPDM folder, named as ShowSocialMediaToolStripMenuItem_Click writes it.
     ''' </summary>
     Private Sub LoadUpSocialMedia()
         On Error Resume Next
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMamazon.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMAmazon.txt") = False Then
             AmazonToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMebay.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMEbay.txt") = False Then
             EbayToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMfacebook.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMFacebook.txt") = False Then
             FacebookToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMflickr.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMFlickr.txt") = False Then
             FlickrToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMmyspace.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMMySpace.txt") = False Then
             MySpaceToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMskype.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMSkype.txt") = False Then
             SkypeToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMtwitter.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMTwitter.txt") = False Then
             TwitterToolStripMenuItem.Visible = False
         End If
-        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMyoutube.txt") = False Then
+        If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\SMYouTube.txt") = False Then
             YouTubeToolStripMenuItem.Visible = False
         End If
     End Sub
@@ -422,7 +421,7 @@ Public Class Form1
         ' The file holds 0, 15, 30 or 60 as written by the Announce Time items. If the file is
         ' missing or its text is not a number, the error is skipped and hitMe keeps its old value.
         ' Any value other than 15, 30 or 60 leaves Off checked and both timers disabled.
-        hitMe = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\Timeini.txt")
+        hitMe = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\TimeIni.txt")
         Timer1.Enabled = False
         Timer2.Enabled = False
         Select Case hitMe
@@ -867,7 +866,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         On Error Resume Next
-        hitMe = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\Timeini.txt")
+        hitMe = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\TimeIni.txt")
         Select Case hitMe
             Case 15
                 If Now.Minute = 15 Or Now.Minute = 30 Or Now.Minute = 45 Or Now.Minute = 0 Then
