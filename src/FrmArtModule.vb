@@ -44,13 +44,15 @@ Public Class FrmArtModule
 
     ''' <summary>
     ''' Steps wrap around at both ends. A chosen skin replaces the user's own picture, also at the
-    ''' next start, so customIni.txt is deleted.
+    ''' next start, so customIni.txt is deleted. A step is never start-up, even where a custom
+    ''' picture kept Form1.LoadUpDefaultSkin from setting swStartup to 1.
     ''' </summary>
     Private Sub StepSkin(ByVal stepBy As Integer)
         On Error Resume Next
         Form1.cntSkin = (Form1.cntSkin - 1 + stepBy + skinNames.Length) Mod skinNames.Length + 1
         File.Delete(Form1.DocumentsPath & "\StartPDM\customIni.txt")
         Form1.swCustomImage = 0
+        Form1.swStartup = 1
         Skin()
     End Sub
 
