@@ -133,6 +133,7 @@ Public Class DataModuleTests
     Public Sub J33_SwipeHidesTheModule()
         OnUI(Sub()
                  Dim data = OpenModule()
+                 Forms.Form1.VoiceOn()
                  Raise(data.btnHide, "OnMouseEnter")
                  Assert.False(data.Visible)
              End Sub)
