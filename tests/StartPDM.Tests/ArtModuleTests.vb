@@ -3,10 +3,7 @@
 Public Class ArtModuleTests
     <Fact>
     Public Sub J24_ChosenSkinIsShownSavedAndNamed()
-        Dim picture = Path.Combine(Docs, "own.png")
-        Using own As New Bitmap(5, 8)
-            own.Save(picture, Imaging.ImageFormat.Png)
-        End Using
+        Dim picture = OwnPicture(5, 8)
         Dim said = Output(Sub()
                               StartProgram(Sub()
                                                WriteSetting("pic1.txt", picture)
@@ -34,10 +31,7 @@ Public Class ArtModuleTests
 
     <Fact>
     Public Sub J25_OwnPictureInASlotBecomesTheStartImage()
-        Dim picture = Path.Combine(Docs, "own.png")
-        Using own As New Bitmap(5, 8)
-            own.Save(picture, Imaging.ImageFormat.Png)
-        End Using
+        Dim picture = OwnPicture(5, 8)
         Dim said = Output(Sub()
                               StartProgram()
                               Forms.FrmArtModule.SaveCustomImage(3, picture)

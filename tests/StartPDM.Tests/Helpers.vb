@@ -109,6 +109,15 @@ Friend Module Helpers
         Loop
     End Sub
 
+    ''' <summary>Saves a picture of the user's own, of the given size, and returns its path.</summary>
+    Public Function OwnPicture(ByVal width As Integer, ByVal height As Integer) As String
+        Dim picture = Path.Combine(Docs, "own" & width & "x" & height & ".png")
+        Using own As New Bitmap(width, height)
+            own.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Return picture
+    End Function
+
     Public Function Mouse(ByVal button As MouseButtons) As MouseEventArgs
         Return New MouseEventArgs(button, 1, 0, 0, 0)
     End Function

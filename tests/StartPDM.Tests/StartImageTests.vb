@@ -240,17 +240,19 @@ Public Class StartImageTests
 
     <Fact>
     Public Sub J19_ShutdownRestartAndLogoffRunShutdownAndEndTheProgram()
-        For Each choice In {({"shutdown -s", "shutting windows down"}), ({"shutdown -r", "restarting"}), ({"shutdown -l", "logging off user"})}
-            Dim said = Output(Sub()
-                                  StartProgram()
-                                  Dim image = Forms.Form1
-                                  Dim item = If(choice(0).EndsWith("s"), image.ShutdownWindowsToolStripMenuItem, If(choice(0).EndsWith("r"), image.RestartWindowsToolStripMenuItem, image.LogoffUserToolStripMenuItem))
-                                  item.PerformClick()
-                                  Assert.True(image.IsDisposed)
-                              End Sub)
-            Assert.Contains(choice(1), said)
-            Assert.Contains(choice(0), Ran(choice(0)))
-        Next
+        Dim check = Sub(item As Func(Of StartPDM.Form1, ToolStripMenuItem), command As String, phrase As String)
+                        Dim said = Output(Sub()
+                                              StartProgram()
+                                              Dim image = Forms.Form1
+                                              item(image).PerformClick()
+                                              Assert.True(image.IsDisposed)
+                                          End Sub)
+                        Assert.Contains(phrase, said)
+                        Assert.Contains(command, Ran(command))
+                    End Sub
+        check(Function(f) f.ShutdownWindowsToolStripMenuItem, "shutdown -s", "speak: shutting windows down.")
+        check(Function(f) f.RestartWindowsToolStripMenuItem, "shutdown -r", "speak: shutting windows down and restarting.")
+        check(Function(f) f.LogoffUserToolStripMenuItem, "shutdown -l", "speak: logging off user")
     End Sub
 
     <Fact>
@@ -307,10 +309,7 @@ Public Class StartImageTests
 
     <Fact>
     Public Sub J23_SettingsAreRestoredAtStart()
-        Dim picture = Path.Combine(Docs, "mine.png")
-        Using own As New Bitmap(7, 9)
-            own.Save(picture, Imaging.ImageFormat.Png)
-        End Using
+        Dim picture = OwnPicture(7, 9)
         OnUI(Sub()
                  StartProgram(Sub()
                                   WriteSetting("customIni.txt", "2")
