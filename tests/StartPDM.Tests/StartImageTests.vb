@@ -79,7 +79,6 @@ Public Class StartImageTests
                               image.WindowsUpdateToolStripMenuItem.PerformClick()
                               image.HelpAndSupportToolStripMenuItem.PerformClick()
                           End Sub)
-        Dim log = Ran("control /name Microsoft.windowsupdate")
         For Each line In {"control.exe", "control /name Microsoft.NetworkAndSharingCenter", "control /name Microsoft.DevicesAndPrinters",
                           "control /name Microsoft.actioncenter", "control /name Microsoft.display", "control /name Microsoft.defaultprograms",
                           "control /name Microsoft.programsandfeatures", "control /name Microsoft.windowsupdate"}
