@@ -20,7 +20,7 @@ Public Class ArtModuleTests
                               Raise(Forms.Form1.PictureBox1, "OnMouseUp", Mouse(MouseButtons.Middle))
                           End Sub)
         Assert.Contains("speak: skin 1, 57chevy", said)
-        Assert.Equal(2, said.Split({vbLf}, StringSplitOptions.None).Count(Function(line) line.Contains("speak: skin 44, waterfall")))
+        Assert.Equal(2, Times(said, "speak: skin 44, waterfall"))
         OnUI(Sub()
                  StartProgram(Sub() WriteSetting("skinIni.txt", "20"))
                  Assert.Equal(20, Forms.Form1.cntSkin)

@@ -57,7 +57,7 @@ Public Class DataModuleTests
                               Raise(data.TextBox3, "OnMouseDown", Mouse(MouseButtons.Left))
                               Assert.Equal("example.org", Clipboard.GetText())
                           End Sub)
-        Assert.Single(said.Split({vbLf}, StringSplitOptions.None), Function(line) line.Contains("speak: copyed to clipboard"))
+        Assert.Equal(1, Times(said, "speak: copyed to clipboard"))
     End Sub
 
     <Fact>

@@ -109,6 +109,11 @@ Friend Module Helpers
         Loop
     End Sub
 
+    ''' <summary>How many lines of the output hold the phrase.</summary>
+    Public Function Times(ByVal said As String, ByVal phrase As String) As Integer
+        Return said.Split({vbLf}, StringSplitOptions.None).Count(Function(line) line.Contains(phrase))
+    End Function
+
     ''' <summary>Saves a picture of the user's own, of the given size, and returns its path.</summary>
     Public Function OwnPicture(ByVal width As Integer, ByVal height As Integer) As String
         Dim picture = Path.Combine(Docs, "own" & width & "x" & height & ".png")

@@ -34,7 +34,7 @@ Public Class StartImageTests
                               Assert.False(Forms.Form2.Visible)
                               Assert.False(Forms.frmDD.Visible)
                           End Sub)
-        Assert.Single(said.Split({vbLf}, StringSplitOptions.None), Function(line) line.Contains("when you double click the start image"))
+        Assert.Equal(1, Times(said, "when you double click the start image"))
     End Sub
 
     <Fact>
@@ -274,7 +274,7 @@ Public Class StartImageTests
                               Forms.Form1.ZalraLincomToolStripMenuItem1.PerformClick()
                               Assert.Equal("off", Forms.Form1.swVoice)
                           End Sub)
-        Assert.Equal(2, said.Split({vbLf}, StringSplitOptions.None).Count(Function(line) line.Contains("speak: papa t software, dot com")))
+        Assert.Equal(2, Times(said, "speak: papa t software, dot com"))
     End Sub
 
     <Fact>
@@ -299,7 +299,7 @@ Public Class StartImageTests
                               image.SetBarMode()
                               Raise(image.PictureBox2, "OnMouseDown", Mouse(MouseButtons.Right))
                           End Sub)
-        Assert.Single(said.Split({vbLf}, StringSplitOptions.None), Function(line) line.Contains("this is your personal data manager."))
+        Assert.Equal(1, Times(said, "this is your personal data manager."))
         Assert.Contains("speak: start, pdm, splash screen", said)
         Assert.Contains("speak: my personal data manager", said)
         Assert.Contains("speak: my art module", said)
