@@ -19,25 +19,26 @@ Public Class FrmArtModule
         "violin60x60", "waterfall60x60"}
 
     ''' <summary>
-    ''' Outside start-up (swStartup = 1) the number is saved in skinIni.txt and the skin is named.
+    ''' The number is saved in skinIni.txt every time, so that a skin chosen before Form1 has loaded
+    ''' is the one that Form1.LoadUpDefaultSkin reads. Outside start-up (swStartup = 1) it is named.
     ''' </summary>
     Public Sub Skin()
         Form1.cntSkinMax = skinNames.Length
         Form1.PictureBox1.Image = My.Resources.ResourceManager.GetObject(skinNames(Form1.cntSkin - 1))
+        My.Computer.FileSystem.WriteAllText(Form1.DocumentsPath & "\StartPDM\skinIni.txt", Form1.cntSkin, False)
         If Form1.swStartup = 1 Then
-            My.Computer.FileSystem.WriteAllText(Form1.DocumentsPath & "\StartPDM\skinIni.txt", Form1.cntSkin, False)
             saySkin()
         End If
     End Sub
 
     ''' <summary>
     ''' The spoken name is the picture's name split into words, without its size: "QuinebaugValley"
-    ''' is said as "Quinebaug Valley".
+    ''' is said as "Quinebaug Valley". In bar mode no skin is loaded (cntSkin 0), and none is named.
     ''' </summary>
     Public Sub saySkin()
         If Form1.swCustomImage = 1 Then
             Form1.speak("the start image is your own picture")
-        Else
+        ElseIf Form1.cntSkin > 0 Then
             Form1.speak("skin " & Form1.cntSkin & ", " & Regex.Replace(skinNames(Form1.cntSkin - 1).Replace("60x60", "").TrimStart("_"c), "\B([A-Z])", " $1"))
         End If
     End Sub

@@ -4,7 +4,10 @@ Public Class CccTests
     <Fact>
     Public Sub J38_CollegeEditionShowsCollegesLoadsManchesterAndSampleEntries()
         Dim said = Output(Sub()
-                              StartProgram(Sub() Forms.frmSplashScreen.swFree = "ccc")
+                              StartProgram(Sub()
+                                               WriteSetting("skinIni.txt", "3")
+                                               Forms.frmSplashScreen.swFree = "ccc"
+                                           End Sub)
                               Assert.Equal("Version 1.3.0 CCC", Forms.frmSplashScreen.lblVersion.Text)
                               Assert.True(Forms.frmCCC.Visible)
                               Assert.False(Forms.Form1.Visible)
@@ -16,6 +19,7 @@ Public Class CccTests
                               Assert.True(Forms.Form1.Visible)
                               Assert.Equal(21, Forms.Form1.cntSkin)
                               Assert.Equal(New Size(90, 90), Forms.Form1.PictureBox1.Image.Size)
+                              Assert.Equal("21", File.ReadAllText(Setting("skinIni.txt")))
                               Forms.Form2.Show()
                               Assert.False(Forms.Form2.LinkzalraLin.Visible)
                               Assert.False(Forms.Form2.TextBox40.Enabled)

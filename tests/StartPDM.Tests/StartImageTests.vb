@@ -210,6 +210,9 @@ Public Class StartImageTests
                  StartProgram(Sub() WriteSetting("swMode.txt", "bar"))
                  Assert.Equal("bar", Forms.frmSplashScreen.swMode)
                  Assert.Equal(Screen.PrimaryScreen.Bounds.Width - 15, Forms.Form1.Left)
+                 Raise(Forms.frmSplashScreen.Button2, "OnClick")
+                 Assert.True(Forms.Form1.Visible)
+                 Assert.Equal(15, Forms.Form1.Width)
              End Sub)
     End Sub
 
