@@ -1,5 +1,6 @@
 ' Stand-in for PrintForm of the Visual Basic PowerPacks, which is not to be had here. There is no
-' printer: Print draws the window into a PNG file and writes that file's path on standard output.
+' printer: Print copies the window as it shows on the screen into a PNG file and writes that file's
+' path on standard output.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -24,14 +25,18 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         ''' <summary>
-        ''' Saves the whole window at PrintFileName or, where that is empty, in the temp folder as
-        ''' DocumentName.png.
+        ''' Saves the window's inside, as the screen shows it, at PrintFileName or, where that is
+        ''' empty, in the temp folder as DocumentName.png.
         ''' </summary>
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
             Dim path As String = PrintFileName
             If String.IsNullOrEmpty(path) Then path = IO.Path.Combine(IO.Path.GetTempPath(), DocumentName & ".png")
-            Using picture As New Bitmap(printForm.Width, printForm.Height)
-                printForm.DrawToBitmap(picture, New Rectangle(0, 0, printForm.Width, printForm.Height))
+            printForm.Refresh()
+            Dim window As Rectangle = printForm.RectangleToScreen(printForm.ClientRectangle)
+            Using picture As New Bitmap(window.Width, window.Height)
+                Using page As Graphics = Graphics.FromImage(picture)
+                    page.CopyFromScreen(window.Location, Point.Empty, window.Size)
+                End Using
                 picture.Save(path, Imaging.ImageFormat.Png)
             End Using
             Console.WriteLine("printed: " & path)

@@ -111,8 +111,10 @@ Public Class DataModuleTests
         If File.Exists(printed) Then File.Delete(printed)
         Dim said = Output(Sub() Raise(OpenModule().Label7, "OnClick"))
         Assert.Contains("printed: " & printed, said)
-        Using page = Image.FromFile(printed)
+        Using page As New Bitmap(printed)
             Assert.True(page.Width > 800)
+            Dim colours = (From x In Enumerable.Range(0, page.Width) From y In Enumerable.Range(0, page.Height) Select page.GetPixel(x, y)).Distinct().Count()
+            Assert.True(colours > 20, colours & " colours")
         End Using
     End Sub
 
