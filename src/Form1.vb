@@ -149,7 +149,8 @@ Public Class Form1
     ''' Only the first dropped file is handled. The lower-cased file name is searched for each
     ''' extension anywhere in the name, not only at the end. The groups are tested in the order
     ''' documents, pictures, music, videos, and the first match wins. The copy keeps the lower-cased
-    ''' name in the target folder.
+    ''' name in the target folder. A copy that fails, for example because a file of that name is
+    ''' already there, is not announced: its error is shown in a message box.
     ''' </summary>
     Private Sub picturebox1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureBox1.DragDrop
         Dim s As String
@@ -167,7 +168,7 @@ Public Class Form1
             s.Contains(".html") Or
             s.Contains(".zip") Then
             My.Computer.FileSystem.CopyFile(GetFullPath(MyFiles(0)), (DocumentsPath & "\" & s))
-            speak("copyed to your documents folder")
+            If Err.Number = 0 Then speak("copyed to your documents folder")
         ElseIf s.Contains(".jpg") Or
             s.Contains(".jpeg") Or
             s.Contains(".bmp") Or
@@ -177,7 +178,7 @@ Public Class Form1
             s.Contains(".tif") Or
             s.Contains(".pdn") Then
             My.Computer.FileSystem.CopyFile(GetFullPath(MyFiles(0)), (PicturesPath & "\" & s))
-            speak("copyed to your pictures folder")
+            If Err.Number = 0 Then speak("copyed to your pictures folder")
         ElseIf s.Contains(".wav") Or
             s.Contains(".wma") Or
             s.Contains(".mid") Or
@@ -187,7 +188,7 @@ Public Class Form1
             s.Contains(".m4a") Or
             s.Contains(".ra") Then
             My.Computer.FileSystem.CopyFile(GetFullPath(MyFiles(0)), (MusicPath & "\" & s))
-            speak("copyed to your music folder")
+            If Err.Number = 0 Then speak("copyed to your music folder")
         ElseIf s.Contains(".avi") Or
             s.Contains(".wmv") Or
             s.Contains(".mp4") Or
@@ -201,10 +202,11 @@ Public Class Form1
             s.Contains(".rm") Or
             s.Contains(".wlmp") Then
             My.Computer.FileSystem.CopyFile(GetFullPath(MyFiles(0)), (VideosPath & "\" & s))
-            speak("copyed to your videos folder")
+            If Err.Number = 0 Then speak("copyed to your videos folder")
         Else
             MsgBox("File not copied to your Personal folder as it is not a file that belongs in your library of documents, pictures, music or videos. Right click on the Start image and click on modules/modes/more, then more, then Drag and Drop Help for more information.")
         End If
+        If Err.Number <> 0 Then MsgBox(Err.Description, , "File not copied")
     End Sub
     ''' <summary>
     ''' Each new phrase cancels whatever is still being spoken, so speak("") works as a way to stop

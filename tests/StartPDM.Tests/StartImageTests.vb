@@ -47,6 +47,10 @@ Public Class StartImageTests
                    End Sub
         Dim said = Output(Sub()
                               StartProgram()
+                              For Each copied In {Path.Combine(Forms.Form1.DocumentsPath, "letter.txt"), Path.Combine(Forms.Form1.PicturesPath, "photo.png"),
+                                                  Path.Combine(Forms.Form1.MusicPath, "song.mp3"), Path.Combine(Forms.Form1.VideosPath, "clip.mp4")}
+                                  File.Delete(copied)
+                              Next
                               drop("Letter.TXT")
                               drop("photo.png")
                               drop("song.mp3")
@@ -61,6 +65,11 @@ Public Class StartImageTests
         Dim box = AnswerBox(DialogResult.OK)
         OnUI(Sub() drop("program.exe"))
         Assert.Contains("File not copied to your Personal folder", box())
+        ' A file of the same name is already there: the copy fails and is not announced.
+        box = AnswerBox(DialogResult.OK)
+        said = Output(Sub() drop("Letter.TXT"))
+        Assert.DoesNotContain("copyed", said)
+        Assert.Contains("File not copied", box())
     End Sub
 
     <Fact>
