@@ -1275,10 +1275,12 @@ Public Class Form1
         lblBrowser.Top = 60
         speak("I am now in default mode.")
         ' Width is already 60 at this point, so moving Left back by 60 keeps the wider form from
-        ' hanging off the right edge when leaving a bar docked at screen width minus 15.
+        ' hanging off the right edge when leaving a bar docked at screen width minus 15. A form that
+        ' fits on the screen, as when it is already in default mode, stays where it is.
         If frmSplash2.Visible = "true" Then
             frmCCC.moveImageUpperRight()
-        Else : Left = Left - Width
+        ElseIf Left + Width > Screen.PrimaryScreen.Bounds.Width Then
+            Left = Left - Width
         End If
         Show()
         If Not System.IO.Directory.Exists(DocumentsPath & "\StartPDM") Then

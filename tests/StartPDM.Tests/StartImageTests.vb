@@ -214,6 +214,9 @@ Public Class StartImageTests
                      pair(1).PerformClick()
                      Assert.Equal("default", Forms.frmSplashScreen.swMode)
                      Assert.Equal(60, image.Width)
+                     Assert.Equal(Screen.PrimaryScreen.Bounds.Width - 75, image.Left)
+                     pair(1).PerformClick()
+                     Assert.Equal(Screen.PrimaryScreen.Bounds.Width - 75, image.Left)
                      Assert.Equal("default", File.ReadAllText(Setting("swMode.txt")))
                  Next
                  StartProgram(Sub() WriteSetting("swMode.txt", "bar"))
