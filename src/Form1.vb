@@ -225,7 +225,7 @@ Public Class Form1
         stream = File.OpenRead(DocumentsPath & "\StartPDM\MyImage1.png")
         Dim img As Image
         Using stream
-            img = Image.FromStream(stream)
+            img = New Bitmap(Image.FromStream(stream))
         End Using
         PictureBox1.Image = img
     End Sub
@@ -313,6 +313,7 @@ Public Class Form1
     ''' customIni.txt selects slot 1 to 5, and picN.txt holds the path of that slot's image file. A
     ''' missing ini, a non-numeric value (the conversion error is skipped and swX stays 0) or a
     ''' number outside 1 to 5 leaves swCustomImage at 0, so the default skin is applied instead.
+    ''' The picture is copied into a Bitmap of its own, as it may not outlive the stream it is read from.
     ''' </summary>
     Sub LoadUpCustomImage()
         On Error Resume Next
@@ -326,7 +327,7 @@ Public Class Form1
                 stream = File.OpenRead(My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\pic1.txt"))
                 Dim img As Image
                 Using stream
-                    img = Image.FromStream(stream)
+                    img = New Bitmap(Image.FromStream(stream))
                 End Using
                 PictureBox1.Image = img
                 swCustomImage = 1
@@ -335,7 +336,7 @@ Public Class Form1
                 stream = File.OpenRead(My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\pic2.txt"))
                 Dim img As Image
                 Using stream
-                    img = Image.FromStream(stream)
+                    img = New Bitmap(Image.FromStream(stream))
                 End Using
                 PictureBox1.Image = img
                 swCustomImage = 1
@@ -344,7 +345,7 @@ Public Class Form1
                 stream = File.OpenRead(My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\pic3.txt"))
                 Dim img As Image
                 Using stream
-                    img = Image.FromStream(stream)
+                    img = New Bitmap(Image.FromStream(stream))
                 End Using
                 PictureBox1.Image = img
                 swCustomImage = 1
@@ -353,7 +354,7 @@ Public Class Form1
                 stream = File.OpenRead(My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\pic4.txt"))
                 Dim img As Image
                 Using stream
-                    img = Image.FromStream(stream)
+                    img = New Bitmap(Image.FromStream(stream))
                 End Using
                 PictureBox1.Image = img
                 swCustomImage = 1
@@ -362,7 +363,7 @@ Public Class Form1
                 stream = File.OpenRead(My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\pic5.txt"))
                 Dim img As Image
                 Using stream
-                    img = Image.FromStream(stream)
+                    img = New Bitmap(Image.FromStream(stream))
                 End Using
                 PictureBox1.Image = img
                 swCustomImage = 1
