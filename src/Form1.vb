@@ -444,13 +444,14 @@ Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Presses the Windows key, presses the second key, then releases the Windows key last so that
-    ''' it is not left held down.
+    ''' Presses the Windows key, presses and releases the second key, then releases the Windows key
+    ''' last so that neither is left held down.
     ''' </summary>
     Sub Desktop()
         On Error Resume Next
         keybd_event(VK_LWIN, 0, 0, 0)
         keybd_event(77, 0, 0, 0)
+        keybd_event(77, 0, KEYEVENTF_KEYUP, 0)
         keybd_event(VK_LWIN, 0, KEYEVENTF_KEYUP, 0)
     End Sub
     ''' <summary>
