@@ -32,9 +32,9 @@ Public Class frmSplashScreen
     ''' keeps its earlier value.
     ''' </summary>
     Public Sub GetOS()
-        If My.Computer.Info.OSFullName.Contains("8") Then
+        If My.Computer.Info.OSFullName.Contains("Windows 8") Then
             swOS = "Win8"
-        ElseIf My.Computer.Info.OSFullName.Contains("7") Then
+        ElseIf My.Computer.Info.OSFullName.Contains("Windows 7") Then
             swOS = "Win7"
         ElseIf My.Computer.Info.OSFullName.Contains("XP") Then
             swOS = "XP"
@@ -92,8 +92,9 @@ Public Class frmSplashScreen
         ' label's height of 54.
         System.Windows.Forms.Cursor.Position = New System.Drawing.Point(Label4.Location.X + Me.Location.X + 46, Label4.Location.Y + Me.Location.Y + 52)
         Application.DoEvents()
-        ' The key goes to whatever has focus once the events above are handled.
-        SendKeys.Send("{TAB}")
+        ' Tab moves the focus within this form only; a keystroke sent now would go to whatever
+        ' window is active, as this form is not shown yet.
+        ProcessTabKey(True)
 
         tt.SetToolTip(Label3, "First left click, listen, then right click.")
 
