@@ -167,9 +167,11 @@ Partial Public Class Form2
     End Sub
     ''' <summary>
     ''' Every copy handler in this form ends here, so the spoken wording is kept in one place and is
-    ''' read out exactly as written.
+    ''' read out exactly as written. A Clipboard.SetText that failed under the handler's On Error
+    ''' Resume Next leaves Err set, and then nothing is announced.
     ''' </summary>
     Private Sub flashCopied()
+        If Err.Number <> 0 Then Exit Sub
         Form1.speak("copyed to clipboard")
     End Sub
 #End Region 'private subs

@@ -10,7 +10,7 @@ Partial Public Class Form2
 
     Private Sub TextBox109_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox109.MouseDown
         ' Any failure from the clipboard, or from a site that cannot be opened, is swallowed. The
-        ' user gets no message, and on a failed copy flashCopied may still run.
+        ' user gets no message, and on a failed copy flashCopied says nothing.
         On Error Resume Next
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
