@@ -47,19 +47,17 @@ Public Class StartImageTests
                    End Sub
         Dim said = Output(Sub()
                               StartProgram()
-                              For Each copied In {Path.Combine(Forms.Form1.DocumentsPath, "letter.txt"), Path.Combine(Forms.Form1.PicturesPath, "photo.png"),
-                                                  Path.Combine(Forms.Form1.MusicPath, "song.mp3"), Path.Combine(Forms.Form1.VideosPath, "clip.mp4")}
+                              Dim image = Forms.Form1
+                              Dim copies = {Path.Combine(image.DocumentsPath, "letter.txt"), Path.Combine(image.PicturesPath, "photo.png"),
+                                            Path.Combine(image.MusicPath, "song.mp3"), Path.Combine(image.VideosPath, "clip.mp4")}
+                              For Each copied In copies
                                   File.Delete(copied)
                               Next
                               drop("Letter.TXT")
                               drop("photo.png")
                               drop("song.mp3")
                               drop("clip.mp4")
-                              Dim image = Forms.Form1
-                              Assert.True(File.Exists(Path.Combine(image.DocumentsPath, "letter.txt")))
-                              Assert.True(File.Exists(Path.Combine(image.PicturesPath, "photo.png")))
-                              Assert.True(File.Exists(Path.Combine(image.MusicPath, "song.mp3")))
-                              Assert.True(File.Exists(Path.Combine(image.VideosPath, "clip.mp4")))
+                              Assert.All(copies, Sub(copied) Assert.True(File.Exists(copied), copied))
                           End Sub)
         Assert.Contains("speak: copyed to your videos folder", said)
         Dim box = AnswerBox(DialogResult.OK)
