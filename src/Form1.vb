@@ -17,7 +17,7 @@ Public Class Form1
     Public swVoice As String
     Public swStartup As Integer
     Dim readMode As String
-    Dim hitMe As Integer
+    Dim announceInterval As Integer
     Dim tt As New System.Windows.Forms.ToolTip
     Public retVal As String = String.Empty
     Dim synth As New System.Speech.Synthesis.SpeechSynthesizer
@@ -50,13 +50,13 @@ Public Class Form1
     Public VideosPath As String
     Public cntTrial As Integer
     Public cnt100 As Integer
-    Public cnt99 As Integer
+    Public cntDataModuleShown As Integer
     Public cnt96 As Integer
-    Public cnt95 As Integer
+    Public cntScratchPadIntro As Integer
     Public cnt98 As Integer
     Public cnt97 As Integer
-    Public cnt94 As Integer
-    Public cnt93 As Integer
+    Public cntDesktopTip As Integer
+    Public cntBarModeTip As Integer
     Public cntSkin As Integer
     Public cntSkinMax As Integer
     Public firstline As String
@@ -77,9 +77,7 @@ Public Class Form1
         If frmSplashScreen.swMode = "bar" Then
             Left = Screen.PrimaryScreen.Bounds.Width - PictureBox1.Width
         End If
-        Dim tb As System.Windows.Forms.MouseButtons
-        tb = e.Button
-        If tb = System.Windows.Forms.MouseButtons.Middle Then
+        If e.Button = System.Windows.Forms.MouseButtons.Middle Then
             If frmSplashScreen.swMode = "default" Then
                 FrmArtModule.saySkin()
             End If
@@ -121,12 +119,11 @@ Public Class Form1
         frmDD.Hide()
         FrmArtModule.Hide()
         My.Computer.Audio.Stop()
-        ' This reads as (cnt94 = 94) = False, so the long tip is spoken only while cnt94 is not
-        ' yet 94, which is once per run. Later double clicks call speak("") to silence any phrase
-        ' still playing.
-        If cnt94 = 94 = False Then
+        ' The long tip is spoken only while cntDesktopTip is not yet 94, which is once per run.
+        ' Later double clicks call speak("") to silence any phrase still playing.
+        If cntDesktopTip <> 94 Then
             speak("When you double click the start image, your desktop entries are all minimized.")
-            cnt94 = 94
+            cntDesktopTip = 94
         Else
             speak("")
         End If
@@ -212,12 +209,12 @@ Public Class Form1
     ''' Each new phrase cancels whatever is still being spoken, so speak("") works as a way to stop
     ''' speech. When the voice is "off" nothing is spoken and nothing already playing is cancelled.
     ''' </summary>
-    Sub speak(ByVal xxx)
+    Sub speak(ByVal phrase)
         If swVoice = "off" Then
             Exit Sub
         End If
         synth.SpeakAsyncCancelAll()
-        synth.SpeakAsync(LCase(xxx))
+        synth.SpeakAsync(LCase(phrase))
     End Sub
     Sub customImage()
         On Error Resume Next
@@ -311,7 +308,7 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' customIni.txt selects slot 1 to 5, and picN.txt holds the path of that slot's image file. A
-    ''' missing ini, a non-numeric value (the conversion error is skipped and swX stays 0) or a
+    ''' missing ini, a non-numeric value (the conversion error is skipped and slot stays 0) or a
     ''' number outside 1 to 5 leaves swCustomImage at 0, so the default skin is applied instead.
     ''' The picture is copied into a Bitmap of its own, as it may not outlive the stream it is read from.
     ''' </summary>
@@ -319,9 +316,9 @@ Public Class Form1
         On Error Resume Next
         swCustomImage = 0
         If My.Computer.FileSystem.FileExists(DocumentsPath & "\StartPDM\customIni.txt") = False Then Exit Sub
-        Dim swX As Integer
-        swX = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\customIni.txt")
-        Select Case swX
+        Dim slot As Integer
+        slot = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\customIni.txt")
+        Select Case slot
             Case 1
                 Dim stream As Stream
                 stream = File.OpenRead(My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\pic1.txt"))
@@ -387,9 +384,9 @@ Public Class Form1
         On Error Resume Next
         PictureBox1.ContextMenuStrip = ContextMenuStrip1
         cnt100 = 0
-        cnt99 = 0
+        cntDataModuleShown = 0
         cnt96 = 0
-        cnt95 = 0
+        cntScratchPadIntro = 0
         cnt98 = 0
         tt.SetToolTip(PictureBox2, "Click to show/hide the personal data module, right click to show the art module.")
         tt.SetToolTip(lblBrowser, "Click to open your default internet browser.")
@@ -422,12 +419,12 @@ Public Class Form1
         ToolStripMenuItem3.Text = UserName
         checksOff()
         ' The file holds 0, 15, 30 or 60 as written by the Announce Time items. If the file is
-        ' missing or its text is not a number, the error is skipped and hitMe keeps its old value.
-        ' Any value other than 15, 30 or 60 leaves Off checked and both timers disabled.
-        hitMe = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\TimeIni.txt")
+        ' missing or its text is not a number, the error is skipped and announceInterval keeps its
+        ' old value. Any value other than 15, 30 or 60 leaves Off checked and both timers disabled.
+        announceInterval = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\TimeIni.txt")
         Timer1.Enabled = False
         Timer2.Enabled = False
-        Select Case hitMe
+        Select Case announceInterval
             Case 15
                 Every15ToolStripMenuItem.Checked = True
                 Timer1.Enabled = True
@@ -577,9 +574,9 @@ Public Class Form1
         Dim PadPath As String
 
         ' Create file to write to
-        If cnt95 = 0 Then
+        If cntScratchPadIntro = 0 Then
             speak("this is your personal scratch pad. pretty neat. it is a simple windows notepad text box. You can type or paste any text you want here, just in case you need it later.")
-            cnt95 = 1
+            cntScratchPadIntro = 1
         End If
 
         If Not System.IO.Directory.Exists(DocumentsPath & "\StartPDM") Then
@@ -696,9 +693,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A left click toggles the personal data form. cnt99 counts the openings, so the tutorial hint
-    ''' is spoken only on the first one. The caret is placed at the end of TextBox1 so typing
-    ''' continues the existing text. A right click opens the art module, but only in default mode.
+    ''' A left click toggles the personal data form. cntDataModuleShown counts the openings, so the
+    ''' tutorial hint is spoken only on the first one. The caret is placed at the end of TextBox1 so
+    ''' typing continues the existing text. A right click opens the art module, but only in default mode.
     ''' </summary>
     Private Sub PictureBox2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseDown
         On Error Resume Next
@@ -707,10 +704,10 @@ Public Class Form1
                 If Form2.Visible = False Then
                     Form2.Show()
                     Form2.BringToFront()
-                    If cnt99 = 0 Then
+                    If cntDataModuleShown = 0 Then
                         speak("this is your personal data manager. click on the small green question mark at the upper right part of the page for a short tutorial. enjoy.")
                     End If
-                    cnt99 = cnt99 + 1
+                    cntDataModuleShown = cntDataModuleShown + 1
 
                     BringToFront()
                     Form2.TextBox1.SelectionStart = Form2.TextBox1.TextLength
@@ -870,8 +867,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         On Error Resume Next
-        hitMe = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\TimeIni.txt")
-        Select Case hitMe
+        announceInterval = My.Computer.FileSystem.ReadAllText(DocumentsPath & "\StartPDM\TimeIni.txt")
+        Select Case announceInterval
             Case 15
                 If Now.Minute = 15 Or Now.Minute = 30 Or Now.Minute = 45 Or Now.Minute = 0 Then
                     speak("the time is " & Now.ToShortTimeString)
@@ -1323,11 +1320,11 @@ Public Class Form1
         lblBrowser.Top = 90
         Left = Screen.PrimaryScreen.Bounds.Width - 15
         Top = 120
-        ' The full explanation is spoken only while cnt93 is not 93, that is, once per run. Later
-        ' switches get the short sentence.
-        If cnt93 = 93 = False Then
+        ' The full explanation is spoken only while cntBarModeTip is not 93, that is, once per run.
+        ' Later switches get the short sentence.
+        If cntBarModeTip <> 93 Then
             speak("I am now in bar mode, showing and docked at about 1 o clock at the far right hand side of the screen. do you see the green vertical strip? you can drag it, left click, right click and double click. it acts just like a start image. now, click on, set default mode.")
-            cnt93 = 93
+            cntBarModeTip = 93
         Else
             speak("I am now in bar mode, showing and docked at about 1 o clock at the far right hand side of the screen.")
         End If

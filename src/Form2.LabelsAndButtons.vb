@@ -5,7 +5,7 @@ Partial Public Class Form2
     ''' Button1_Click sets this to 1 after speaking its note once. Any other value makes that note
     ''' play again.
     ''' </summary>
-    Public cnt92 As Integer
+    Public cntStartImageNote As Integer
     Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
 
     Private Sub TextBox109_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox109.MouseDown
@@ -185,12 +185,11 @@ Partial Public Class Form2
             Form1.Top = Me.Top
             Form1.Show()
             Form1.BringToFront()
-            ' VB reads this as (cnt92 = 1) = False, which is the same as cnt92 <> 1. So the note
-            ' is spoken each time until cnt92 holds 1. After that it stays quiet for the life of
-            ' this form instance, because hiding the form does not reset the field.
-            If cnt92 = 1 = False Then
+            ' The note is spoken each time until cntStartImageNote holds 1. After that it stays quiet
+            ' for the life of this form instance, because hiding the form does not reset the field.
+            If cntStartImageNote <> 1 Then
                 Form1.speak("start image now showing in upper left corner of this window")
-                cnt92 = 1
+                cntStartImageNote = 1
             Else
 
             End If 'end of popup speak once
@@ -236,7 +235,7 @@ Partial Public Class Form2
                 Form1.speak("this is the actual file that contains your email address, encrypted. Wow. Let some hacker try and decode this one. I don't think so. He or she will need several years of advanced mathematics study, and about 200 years of trial and error to get maybe the first letter of your email address. If you like, close this note pad window and click on the grey, data module rectangle between the letter A, and the letter B, to get the data module back.")
                 openEmailFile()
                 ' Hide keeps this form and its entries in memory. Showing it again brings back the
-                ' same values and the same cnt92 state.
+                ' same values and the same cntStartImageNote state.
                 Me.Hide()
         End Select
     End Sub

@@ -168,12 +168,12 @@ Partial Public Class Form2
         On Error Resume Next
         My.Computer.Audio.Play(My.Resources.knock, AudioPlayMode.Background)
         System.Threading.Thread.Sleep(1000)
-        If cnt98 = 0 Then
+        If cntSaveNote = 0 Then
             Form1.speak("data is encrypted and saved to your hard drive. did you hear the vault door close? the data is saved in your documents folder, in the folder named start PDM. at some point, you may want to check out the my data text files, in the start PDM folder, to see the advanced level of encryption i am using.")
         Else
             Form1.speak("data is encrypted and saved to your hard drive")
         End If
-        cnt98 = 1
+        cntSaveNote = 1
         WriteFile()
     End Sub
     Public Sub papaTsoftware()

@@ -115,7 +115,7 @@ Partial Public Class Form2
         Me.Top = 8
 
         ' The counters are zeroed on every load, before ReadFile runs.
-        cnt98 = 0
+        cntSaveNote = 0
         cnt97 = 0
         cnt90 = 0
         cnt91 = 0
@@ -134,7 +134,7 @@ Partial Public Class Form2
         Form1.BringToFront()
     End Sub
 
-    Public cnt98 As Integer
+    Public cntSaveNote As Integer
     Public cnt97 As Integer
 
     Public cnt90 As Integer
