@@ -66,7 +66,7 @@ Partial Class Form1
         Me.YouTubeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MyScratchPadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuFromAcorns = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuModulesModesMore = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItemSplash = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItemIntroduction = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItemData = New System.Windows.Forms.ToolStripMenuItem()
@@ -74,7 +74,7 @@ Partial Class Form1
         Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItemDefaultMode = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItemBarMode = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ZalraLinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HideMeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoseSightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DragAndDropHelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -452,12 +452,12 @@ Partial Class Form1
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(218, 6)
         '
-        'ToolStripMenuFromAcorns
+        'ToolStripMenuModulesModesMore
         '
-        Me.ToolStripMenuFromAcorns.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemSplash, Me.ToolStripMenuItemIntroduction, Me.ToolStripMenuItemData, Me.ToolStripMenuItemArt, Me.ToolStripMenuItem10, Me.ZalraLinToolStripMenuItem})
-        Me.ToolStripMenuFromAcorns.Name = "ToolStripMenuFromAcorns"
-        Me.ToolStripMenuFromAcorns.Size = New System.Drawing.Size(221, 22)
-        Me.ToolStripMenuFromAcorns.Text = "Modules/Modes/More"
+        Me.ToolStripMenuModulesModesMore.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemSplash, Me.ToolStripMenuItemIntroduction, Me.ToolStripMenuItemData, Me.ToolStripMenuItemArt, Me.ToolStripMenuItem10, Me.MoreToolStripMenuItem})
+        Me.ToolStripMenuModulesModesMore.Name = "ToolStripMenuModulesModesMore"
+        Me.ToolStripMenuModulesModesMore.Size = New System.Drawing.Size(221, 22)
+        Me.ToolStripMenuModulesModesMore.Text = "Modules/Modes/More"
         '
         'ToolStripMenuItemSplash
         '
@@ -502,12 +502,12 @@ Partial Class Form1
         Me.ToolStripMenuItemBarMode.Size = New System.Drawing.Size(146, 22)
         Me.ToolStripMenuItemBarMode.Text = "Bar Mode"
         '
-        'ZalraLinToolStripMenuItem
+        'MoreToolStripMenuItem
         '
-        Me.ZalraLinToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideMeToolStripMenuItem, Me.LoseSightToolStripMenuItem, Me.DragAndDropHelpToolStripMenuItem})
-        Me.ZalraLinToolStripMenuItem.Name = "ZalraLinToolStripMenuItem"
-        Me.ZalraLinToolStripMenuItem.Size = New System.Drawing.Size(210, 22)
-        Me.ZalraLinToolStripMenuItem.Text = "More ..."
+        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideMeToolStripMenuItem, Me.LoseSightToolStripMenuItem, Me.DragAndDropHelpToolStripMenuItem})
+        Me.MoreToolStripMenuItem.Name = "MoreToolStripMenuItem"
+        Me.MoreToolStripMenuItem.Size = New System.Drawing.Size(210, 22)
+        Me.MoreToolStripMenuItem.Text = "More ..."
         '
         'HideMeToolStripMenuItem
         '
@@ -561,7 +561,7 @@ Partial Class Form1
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComputerToolStripMenuItem, Me.ToolStripSeparator13, Me.ControlPanelToolStripMenuItem, Me.ToolStripSeparator7, Me.ToolStripMenuItem3, Me.DownloadsToolStripMenuItem, Me.DocumentsToolStripMenuItem, Me.PicturesToolStripMenuItem, Me.ToolStripMenuItem2, Me.VideosToolStripMenuItem, Me.ToolStripSeparator3, Me.GoogleToolStripMenuItem, Me.ToolStripSeparator2, Me.ToolStripMenuItem4, Me.AmazonToolStripMenuItem, Me.EbayToolStripMenuItem, Me.FacebookToolStripMenuItem, Me.FlickrToolStripMenuItem, Me.MySpaceToolStripMenuItem, Me.SkypeToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.YouTubeToolStripMenuItem, Me.ToolStripSeparator1, Me.MyScratchPadToolStripMenuItem, Me.ToolStripSeparator4, Me.ToolStripMenuFromAcorns, Me.ToolStripMenuItem1, Me.ZalraLincomToolStripMenuItem, Me.ExitProgramToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComputerToolStripMenuItem, Me.ToolStripSeparator13, Me.ControlPanelToolStripMenuItem, Me.ToolStripSeparator7, Me.ToolStripMenuItem3, Me.DownloadsToolStripMenuItem, Me.DocumentsToolStripMenuItem, Me.PicturesToolStripMenuItem, Me.ToolStripMenuItem2, Me.VideosToolStripMenuItem, Me.ToolStripSeparator3, Me.GoogleToolStripMenuItem, Me.ToolStripSeparator2, Me.ToolStripMenuItem4, Me.AmazonToolStripMenuItem, Me.EbayToolStripMenuItem, Me.FacebookToolStripMenuItem, Me.FlickrToolStripMenuItem, Me.MySpaceToolStripMenuItem, Me.SkypeToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.YouTubeToolStripMenuItem, Me.ToolStripSeparator1, Me.MyScratchPadToolStripMenuItem, Me.ToolStripSeparator4, Me.ToolStripMenuModulesModesMore, Me.ToolStripMenuItem1, Me.ZalraLincomToolStripMenuItem, Me.ExitProgramToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.ShowItemToolTips = False
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(222, 546)
@@ -726,7 +726,7 @@ Partial Class Form1
     Friend WithEvents YouTubeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MyScratchPadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuFromAcorns As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuModulesModesMore As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemIntroduction As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemData As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemArt As System.Windows.Forms.ToolStripMenuItem
@@ -742,7 +742,7 @@ Partial Class Form1
     Friend WithEvents ShowSocialMediaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RemoveAllSocialMediaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HowToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZalraLinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HideMeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoseSightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
